@@ -1,5 +1,22 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class acMenu
     Inherits System.Windows.Forms.UserControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1716,4 +1733,255 @@ Partial Class acMenu
         Me.PerformLayout()
 
     End Sub
+
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmbTemplate As System.Windows.Forms.ComboBox
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tlbCompany As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tlbClients As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmbClients As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents dateInvoice As System.Windows.Forms.DateTimePicker
+    Friend WithEvents chkInvoiceDueDate As System.Windows.Forms.CheckBox
+    Friend WithEvents TableLayoutPanel7 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents cmbFieldPlus1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbFieldFix1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbFieldName1 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtField1 As System.Windows.Forms.TextBox
+    Friend WithEvents cmbCompany As System.Windows.Forms.ComboBox
+    Friend WithEvents chkField1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkField2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkField3 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkField4 As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStrip5 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbFields As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cmbFieldName3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbFieldName4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbFieldFix2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbFieldPlus2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbFieldFix3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbFieldFix4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbFieldPlus3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbFieldPlus4 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtField2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtField3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtField4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents tlbInvoice As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lstLanguageSec As System.Windows.Forms.ListBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents tableLayoutProducts As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ToolStrip4 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbProducts As System.Windows.Forms.ToolStripButton
+    Friend WithEvents chkName As System.Windows.Forms.CheckBox
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents txtQty As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label13 As Label
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbPrintInvoice As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents tlbFireInvoice As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmdSearchAndPrintInvoice As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmdSetDefaultSettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmdOpenReportPanel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbSalesReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbCustomerReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbSRReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbItemsReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbPaymentReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbCompanyReport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LogEntriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientsListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemsListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EventLogEntriesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CurrencyListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PaymentModeListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompanyListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProductListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TaxFieldListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InvoiceLabelsListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbLogIn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangePasswordsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateNewUserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LogInWithDifferentUserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SetCompanyLogoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintPreviewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbActivate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbDeactivate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FieldsBindingSource2 As System.Windows.Forms.BindingSource
+    Friend WithEvents Excel_Billing_Software_DB1DataSet As ExcelWorkbook6.Excel_Billing_Software_DB1DataSet
+    Friend WithEvents FieldBindingSource3 As System.Windows.Forms.BindingSource
+    Friend WithEvents FieldBindingSource4 As System.Windows.Forms.BindingSource
+    Friend WithEvents FieldsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents tlbAddToInvoice As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents chkDescription As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents cmbProd As System.Windows.Forms.ComboBox
+    Friend WithEvents gridProducts As System.Windows.Forms.DataGridView
+    Friend WithEvents IDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UnitPriceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MRPDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TaxableDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DescriptionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StockDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StockCountDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StockWarnAtDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents lstProducts As System.Windows.Forms.ListBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents ToolStrip7 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlbClearItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents chkAddProducts As System.Windows.Forms.CheckBox
+    Friend WithEvents IDDataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EnglishDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HindiDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MarathiDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DefinedNamesDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CellAddressDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GujaratiDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PunjabiDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BengaliDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TeluguDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TamilDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LanguagesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TableAdapterManager As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.TableAdapterManager
+    Friend WithEvents ClientsTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.ClientsTableAdapter
+    Friend WithEvents CurrencyTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.CurrencyTableAdapter
+    Friend WithEvents FieldsTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.FieldsTableAdapter
+    Friend WithEvents InvoiceFieldsTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.InvoiceFieldsTableAdapter
+    Friend WithEvents InvoiceMainTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.InvoiceMainTableAdapter
+    Friend WithEvents InvoicePaymentTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.InvoicePaymentTableAdapter
+    Friend WithEvents InvoiceShipmentTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.InvoiceShipmentTableAdapter
+    Friend WithEvents LanguagesTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.LanguagesTableAdapter
+    Friend WithEvents PaymentModeTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.PaymentModeTableAdapter
+    Friend WithEvents ProductsTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.ProductsTableAdapter
+    Friend WithEvents TermsTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.TermsTableAdapter
+    Friend WithEvents InvoiceMainBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents InvoiceBodyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents InvoiceBodyTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.InvoiceBodyTableAdapter
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents ToolStrip6 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents chkClientID As System.Windows.Forms.CheckBox
+    Friend WithEvents SalesPersonalsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents lblShipCharge As System.Windows.Forms.Label
+    Friend WithEvents InvoiceShipmentBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbClientContact As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents gridFields As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FixDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ValueDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Plus As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents InvoiceFieldsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents gridItems As System.Windows.Forms.DataGridView
+    Friend WithEvents ItemsDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QuantitiesDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AmountDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents gridDefault As System.Windows.Forms.DataGridView
+    Friend WithEvents IDDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TemplateIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PrimaryLanguageIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SecondaryLanguageIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CompanyNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ClientNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SalesRepDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents PoNoDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents RefNoDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents ShipCostDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DueDaysDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents NotesDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UserByDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DateChangeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CurrencyDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProfileNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ClientIDDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents DefaultsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents gridInvoice As System.Windows.Forms.DataGridView
+    Friend WithEvents InvoiceNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents InvoiceDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DueDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PONoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CustomerCompanyDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SalesRepDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GrandTotalDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PaymentStatusDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CompanyName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CustomerID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SalesRep As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RefNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PrimaryLanguage As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SecondaryLanguage As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ProfileBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SalesPersonalsTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.SalesPersonalsTableAdapter
+    Friend WithEvents ProfileTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.ProfileTableAdapter
+    Friend WithEvents DefaultsTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.DefaultsTableAdapter
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompanyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemProductToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbPriLang As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbPriEng As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbPriHindi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbPriMarathi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbSecLang As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbSecEng As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbSecHindi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbSecMarathi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbTemp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbTemp1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbTemp2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlbTemp3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmbLanguages As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents tlbStatusText As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tlbPB As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents CompanyTableAdapter As ExcelWorkbook6.Excel_Billing_Software_DB1DataSetTableAdapters.CompanyTableAdapter
+    Friend WithEvents CompanyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ClientsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CurrencyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PaymentModeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents InvoicePaymentBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents openFD As System.Windows.Forms.OpenFileDialog
 End Class

@@ -226,7 +226,7 @@ Partial Public Class acMenu
     Private Sub lstLanguageSec_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstLanguageSec.SelectedIndexChanged
         generateInvoiceFormat(False, sender)
     End Sub
-    Private Sub lstLanguagePri_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lstLanguagePri_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstLanguagePri.SelectedIndexChanged
         generateInvoiceFormat(False, sender)
     End Sub
     Private Sub tlbInvoice_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tlbInvoice.Click
@@ -245,6 +245,94 @@ Partial Public Class acMenu
     End Sub
     Private Sub cmbTemplate_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTemplate.SelectionChangeCommitted
         changeTemplate()
+    End Sub
+
+    Private Sub acMenu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        oXl = Globals.ThisWorkbook.Application
+        TermsTableAdapter.Fill(Excel_Billing_Software_DB1DataSet.Terms)
+        FieldsTableAdapter.Fill(Excel_Billing_Software_DB1DataSet.Fields)
+        SalesPersonalsTableAdapter.Fill(Excel_Billing_Software_DB1DataSet.SalesPersonals)
+        cmbCompany.DataSource = CompanyBindingSource
+        cmbClients.DataSource = ClientsBindingSource
+        CompanyTableAdapter.Fill(Excel_Billing_Software_DB1DataSet.Company)
+        cmbTemplate.SelectedIndex = 0
+        changeTemplate()
+    End Sub
+
+    ' The chosen template's sheet becomes the active sheet and its labels are written.
+    Public Sub changeTemplate()
+        oDefinedNameSuffix = cmbTemplate.SelectedIndex + 1
+        oXl.Worksheets(oDefinedNameSuffix).Activate()
+        generateInvoiceFormat(False, cmbTemplate)
+    End Sub
+
+    ' Writes each ticked field's amount beside its label, and the grand total: the sub-total, the
+    ' signed field amounts and the shipping cost.
+    Public Sub calculateFields(ByVal senderObj As Object)
+        Dim oRange As Range
+        Dim fieldChecks() As CheckBox = {chkField1, chkField2, chkField3, chkField4}
+        Dim fieldValues() As TextBox = {txtField1, txtField2, txtField3, txtField4}
+        Dim fieldFixes() As ComboBox = {cmbFieldFix1, cmbFieldFix2, cmbFieldFix3, cmbFieldFix4}
+        Dim fieldSigns() As ComboBox = {cmbFieldPlus1, cmbFieldPlus2, cmbFieldPlus3, cmbFieldPlus4}
+        Dim fieldNames() As String = {"ONE", "TWO", "THREE", "FOUR"}
+        oXl.ActiveSheet.Unprotect(GlobalVariables.oRandomPass)
+        Try
+            Dim subTotal As Double = Val(oXl.Range("SUB_TOTAL_TEXT" & oDefinedNameSuffix).Value)
+            Dim grandTotal As Double = subTotal + Val(txtShipCost.Text)
+            For n As Integer = 0 To 3
+                If fieldChecks(n).Checked Then
+                    ' A "%" field is that percentage of the sub-total, and "-" deducts it.
+                    Dim amount As Double = Val(fieldValues(n).Text)
+                    If fieldFixes(n).Text = "%" Then amount = subTotal * amount / 100
+                    If fieldSigns(n).Text = "-" Then amount = -amount
+                    oRange = oXl.Range("FIELD_" & fieldNames(n) & "_VALUE" & oDefinedNameSuffix)
+                    oRange.Value = amount
+                    grandTotal += amount
+                End If
+            Next
+            oRange = oXl.Range("GRAND_TOTAL_TEXT" & oDefinedNameSuffix)
+            oRange.Value = grandTotal
+        Catch ex As Exception
+
+        End Try
+        oXl.ActiveSheet.Protect(GlobalVariables.oRandomPass)
+    End Sub
+
+    Private Sub tlbUpdateInvoiceDetail_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tlbUpdateInvoiceDetail.Click
+        updateInvoiceDetails()
+    End Sub
+
+    Private Sub invoiceDetail_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles cmbPO.TextChanged, cmbRef.TextChanged, txtDueDaysAllowance.TextChanged, cmbSalesRep.TextChanged, txtShipCost.TextChanged, dateInvoice.ValueChanged, chkPO.CheckedChanged, chkRefNo.CheckedChanged, chkSalesRep.CheckedChanged, chkShipCost.CheckedChanged, chkInvoiceDueDate.Click
+        tlbUpdateInvoiceDetail.Enabled = True
+    End Sub
+
+    Private Sub field_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles chkField1.Click, chkField2.Click, chkField3.Click, chkField4.Click,
+            cmbFieldName1.SelectionChangeCommitted, cmbFieldName2.SelectionChangeCommitted, cmbFieldName3.SelectionChangeCommitted, cmbFieldName4.SelectionChangeCommitted,
+            cmbFieldFix1.SelectionChangeCommitted, cmbFieldFix2.SelectionChangeCommitted, cmbFieldFix3.SelectionChangeCommitted, cmbFieldFix4.SelectionChangeCommitted,
+            cmbFieldPlus1.SelectionChangeCommitted, cmbFieldPlus2.SelectionChangeCommitted, cmbFieldPlus3.SelectionChangeCommitted, cmbFieldPlus4.SelectionChangeCommitted
+        generateInvoiceFormat(False, sender)
+    End Sub
+
+    Private Sub cmbCompany_SelectionChangeCommitted(ByVal sender As Object, ByVal e As EventArgs) Handles cmbCompany.SelectionChangeCommitted
+        oXl.ActiveSheet.Unprotect(GlobalVariables.oRandomPass)
+        oXl.Range("COMPANY_NAME_TEXT" & oDefinedNameSuffix).Value = cmbCompany.GetItemText(cmbCompany.SelectedItem)
+        oXl.ActiveSheet.Protect(GlobalVariables.oRandomPass)
+    End Sub
+
+    Private Sub tlbCompany_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tlbCompany.Click
+        CompanyTableAdapter.Fill(Excel_Billing_Software_DB1DataSet.Company)
+    End Sub
+
+    Private Sub tlbClients_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tlbClients.Click
+        ClientsTableAdapter.Fill(Excel_Billing_Software_DB1DataSet.Clients)
+    End Sub
+
+    Private Sub tlbProducts_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tlbProducts.Click
+        ProductsTableAdapter.Fill(Excel_Billing_Software_DB1DataSet.Products)
+    End Sub
+
+    Private Sub tlbFields_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tlbFields.Click
+        FieldsTableAdapter.Fill(Excel_Billing_Software_DB1DataSet.Fields)
     End Sub
 
 End Class
