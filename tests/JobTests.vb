@@ -25,6 +25,10 @@ Public Class JobTests
     <Fact>
     Public Sub PrimaryLanguageRewritesTheLabels()
         Using pane As New Pane
+            pane.Menu.lstLanguagePri.SelectedIndex = 2
+            Assert.Equal("देयक", pane.Cell("INVOICE_LABEL1"))
+            Assert.Equal("Invoice", pane.Cell("INVOICE_LABEL1", 2))
+            ' The same language twice leaves row 2 blank and a one-cell label without a slash.
             pane.Menu.lstLanguageSec.SelectedIndex = 1
             pane.Menu.lstLanguagePri.SelectedIndex = 1
             Assert.Equal("बीजक", pane.Cell("INVOICE_LABEL1"))
@@ -98,12 +102,18 @@ Public Class JobTests
                 .txtField2.Text = "10"
                 .cmbFieldFix2.SelectedIndex = 0
                 .cmbFieldPlus2.SelectedIndex = 0
+                .chkField1.Checked = True
+                .txtField1.Text = "15"
+                .cmbFieldFix1.SelectedIndex = 1
+                .cmbFieldPlus1.SelectedIndex = 1
                 .txtShipCost.Text = "5"
                 .calculateFields(Nothing)
             End With
             Assert.Equal(200.0, pane.Cell("SUB_TOTAL_TEXT1"))
             Assert.Equal(20.0, pane.Cell("FIELD_TWO_VALUE1"))
-            Assert.Equal(225.0, pane.Cell("GRAND_TOTAL_TEXT1"))
+            Assert.Equal(-15.0, pane.Cell("FIELD_ONE_VALUE1"))
+            Assert.Null(pane.Cell("FIELD_THREE_VALUE1"))
+            Assert.Equal(210.0, pane.Cell("GRAND_TOTAL_TEXT1"))
         End Using
     End Sub
 

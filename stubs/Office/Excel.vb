@@ -83,9 +83,7 @@ Namespace Microsoft.Office.Interop.Excel
         End Property
 
         Public Sub Activate()
-            For Each ws In oSheet.Workbook.Worksheets
-                ws.View.TabSelected = ws Is oSheet
-            Next
+            oSheet.View.TabSelected = True
             oSheet.Workbook.View.ActiveTab = oSheet.Index - 1
         End Sub
 
