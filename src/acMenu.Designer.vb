@@ -1943,7 +1943,7 @@ Partial Class acMenu
     Friend WithEvents SalesRepDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents GrandTotalDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PaymentStatusDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents CompanyName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend Shadows WithEvents CompanyName As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CustomerID As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents SalesRep As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents RefNo As System.Windows.Forms.DataGridViewTextBoxColumn
