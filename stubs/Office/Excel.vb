@@ -94,21 +94,15 @@ Namespace Microsoft.Office.Interop.Excel
         ' As Excel does, a wrong password leaves the sheet protected and fails.
         Public Sub Unprotect(ByVal Password As String)
             If Not oSheet.Protection.IsProtected Then Exit Sub
-            Dim stored = PasswordHash()
+            Dim protection = oSheet.WorksheetXml.DocumentElement.Item("sheetProtection", oSheet.WorksheetXml.DocumentElement.NamespaceURI)
+            Dim stored = protection.GetAttribute("password")
             oSheet.Protection.SetPassword(Password)
-            If PasswordHash() <> stored Then
-                oSheet.Protection.SetPassword("")
-                If stored <> "" Then oSheet.WorksheetXml.DocumentElement.Item("sheetProtection", oSheet.WorksheetXml.DocumentElement.NamespaceURI).SetAttribute("password", stored)
-                oSheet.Protection.IsProtected = True
+            If stored <> "" AndAlso protection.GetAttribute("password") <> stored Then
+                protection.SetAttribute("password", stored)
                 Throw New COMException("The password you supplied is not correct.", &H800A03EC)
             End If
             oSheet.Protection.IsProtected = False
         End Sub
-
-        Private Function PasswordHash() As String
-            Dim node = oSheet.WorksheetXml.DocumentElement.Item("sheetProtection", oSheet.WorksheetXml.DocumentElement.NamespaceURI)
-            Return If(node Is Nothing, "", node.GetAttribute("password"))
-        End Function
     End Class
 
     Public Class Name
