@@ -80,8 +80,8 @@ Partial Public Class acMenu
         ' Unprotect sits outside the Try, so if it fails nothing below runs, including the Protect
         ' call.
         oXl.ActiveSheet.Unprotect(GlobalVariables.oRandomPass)
-        ' Any exception, e.g. CDbl on an empty txtDueDaysAllowance, ends the remaining writes
-        ' without a message, but the sheet is still protected again below.
+        ' Any exception ends the remaining writes without a message, but the sheet is still
+        ' protected again below.
         Try
             If chkPO.Checked Then
                 oRange = oXl.Range("PO_NO_TEXT" & oDefinedNameSuffix)
@@ -91,7 +91,13 @@ Partial Public Class acMenu
                 oRange = oXl.Range("DUE_DATE_TEXT" & oDefinedNameSuffix)
                 ' The due date is the picker date plus the allowance in days, e.g. 1 March plus
                 ' "30" gives 31 March.
-                oRange.Value = dateInvoice.Value.AddDays(CDbl(txtDueDaysAllowance.Text))
+                ' An allowance that is not a number is not written, and the alert tells the user.
+                If IsNumeric(txtDueDaysAllowance.Text) Then
+                    oRange.Value = dateInvoice.Value.AddDays(CDbl(txtDueDaysAllowance.Text))
+                Else
+                    message.ErrorFlag = False
+                    message.Show(New frmAlrtLbl().lblAlrtTxtDueDays.Text, MessageBoxButtons.OK)
+                End If
             End If
             If chkRefNo.Checked Then
                 oRange = oXl.Range("REF_NO_TEXT" & oDefinedNameSuffix)

@@ -90,6 +90,14 @@ Public Class JobTests
                 .cmbPO.Text = "PO-8"
                 .tlbUpdateInvoiceDetail.PerformClick()
                 Assert.Equal("PO-8", pane.Cell("PO_NO_TEXT1"))
+                ' An allowance that is not a number is not written; the alert says so, the rest is written.
+                .chkInvoiceDueDate.Checked = True
+                .txtDueDaysAllowance.Text = ""
+                .cmbRef.Text = "R-2"
+                .tlbUpdateInvoiceDetail.PerformClick()
+                Assert.Equal("R-2", pane.Cell("REF_NO_TEXT1"))
+                Assert.Equal(New DateTime(2026, 3, 31), pane.Cell("DUE_DATE_TEXT1"))
+                Assert.StartsWith("The due date was not written", Application.OpenForms.OfType(Of message)().Single().lblText.Text)
             End With
         End Using
     End Sub
