@@ -232,7 +232,7 @@ Partial Public Class acMenu
     Private Sub lstLanguageSec_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstLanguageSec.SelectedIndexChanged
         generateInvoiceFormat(False, sender)
     End Sub
-    Private Sub lstLanguagePri_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstLanguagePri.SelectedIndexChanged
+    Private Sub lstLanguagePri_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstLanguagePri.SelectedIndexChanged
         generateInvoiceFormat(False, sender)
     End Sub
     Private Sub tlbInvoice_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tlbInvoice.Click
@@ -249,7 +249,7 @@ Partial Public Class acMenu
         tlbPrint.Enabled = True
         cmdExportAsInvoice.Enabled = True
     End Sub
-    Private Sub cmbTemplate_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTemplate.SelectionChangeCommitted
+    Private Sub cmbTemplate_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTemplate.SelectionChangeCommitted
         changeTemplate()
     End Sub
 
