@@ -42,7 +42,6 @@ Partial Public Class acMenu
                 ' so both must list the terms in the same order.
                 Dim i As Integer = TermsBindingSource.Find("Defined_Names", oRangeText)
                 If i >= 0 Then
-                    Dim lngRow As Integer = i 'get the Row index in gridLabels like i
                     With oXl.Range(oRangeText & oDefinedNameSuffix) 'Defined name for text
                         ' A label range of two or more cells holds the primary text in row 1 and
                         ' the secondary text in row 2; both are blanked first so a stale second
@@ -56,18 +55,18 @@ Partial Public Class acMenu
 
                             ' When both languages are the same, row 2 stays blank.
                             If languagePri = languageSec Then
-                                .Rows(1).Cells(1).Value = gridLabels.Rows(lngRow).Cells(languagePri).Value
+                                .Rows(1).Cells(1).Value = gridLabels.Rows(i).Cells(languagePri).Value
                             Else
-                                .Rows(1).Cells(1).Value = gridLabels.Rows(lngRow).Cells(languagePri).Value
-                                .Rows(2).Cells(1).Value = gridLabels.Rows(lngRow).Cells(languageSec).Value
+                                .Rows(1).Cells(1).Value = gridLabels.Rows(i).Cells(languagePri).Value
+                                .Rows(2).Cells(1).Value = gridLabels.Rows(i).Cells(languageSec).Value
                             End If
                         Else
                             If languagePri = languageSec Then
-                                .Value = gridLabels.Rows(lngRow).Cells(languagePri).Value
+                                .Value = gridLabels.Rows(i).Cells(languagePri).Value
                             Else
                                 ' A single-cell label joins both languages, e.g. "Invoice /
                                 ' Facture".
-                                .Value = gridLabels.Rows(lngRow).Cells(languagePri).Value & " / " & gridLabels.Rows(lngRow).Cells(languageSec).Value
+                                .Value = gridLabels.Rows(i).Cells(languagePri).Value & " / " & gridLabels.Rows(i).Cells(languageSec).Value
                             End If
                         End If
                     End With
