@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Runtime.InteropServices
 Imports OfficeOpenXml
 
-' One test a job of the pane, each through the workbook as the host opens it, reading the sheet back.
-Public Class JobTests
+' Tests of the pane, each through the workbook as the host opens it, reading the sheet back.
+Public Class AcMenuTests
 
     <Fact>
     Public Sub StartFillsTheListsAndWritesTemplateOne()
